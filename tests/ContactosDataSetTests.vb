@@ -11,7 +11,7 @@ Public Class ContactosDataSetTests
         Return ds
     End Function
 
-    Private Shared Sub AssertTwoContacts(table As ContactosDataSet.ContactosDataTable, anaId As Guid, betoId As Guid)
+    Private Sub AssertTwoContacts(table As ContactosDataSet.ContactosDataTable)
         Assert.Equal(2, table.Count)
         Dim ana = table.FindById(anaId)
         Assert.Equal("ana@mail.test", ana.Email)
@@ -109,7 +109,7 @@ Public Class ContactosDataSetTests
             TwoContacts().WriteXml(file, XmlWriteMode.WriteSchema)
             Dim read As New ContactosDataSet()
             read.ReadXml(file)
-            AssertTwoContacts(read.Contactos, anaId, betoId)
+            AssertTwoContacts(read.Contactos)
         Finally
             IO.File.Delete(file)
         End Try
@@ -121,7 +121,7 @@ Public Class ContactosDataSetTests
         Dim setSerializer As New XmlSerializer(GetType(ContactosDataSet))
         setSerializer.Serialize(text, TwoContacts())
         Dim ds = CType(setSerializer.Deserialize(New StringReader(text.ToString())), ContactosDataSet)
-        AssertTwoContacts(ds.Contactos, anaId, betoId)
+        AssertTwoContacts(ds.Contactos)
 
         Dim table As New ContactosDataSet.ContactosDataTable()
         table.AddContactosRow(anaId, "Ana", Nothing, "ana@mail.test", 7, Nothing, Nothing, Nothing, Nothing)
@@ -141,7 +141,7 @@ Public Class ContactosDataSetTests
     Public Sub CopyAndCloneAreTyped()
         Dim ds = TwoContacts()
         Dim copy = CType(ds.Copy(), ContactosDataSet)
-        AssertTwoContacts(copy.Contactos, anaId, betoId)
+        AssertTwoContacts(copy.Contactos)
 
         Dim clone = CType(ds.Clone(), ContactosDataSet)
         Assert.Equal(0, clone.Contactos.Count)
@@ -149,7 +149,7 @@ Public Class ContactosDataSetTests
         Assert.Equal("Ana", clone.Contactos.FindById(anaId).Denominacion)
 
         Dim tableCopy = CType(ds.Contactos.Copy(), ContactosDataSet.ContactosDataTable)
-        AssertTwoContacts(tableCopy, anaId, betoId)
+        AssertTwoContacts(tableCopy)
     End Sub
 
     Private Shared Function BinaryRoundTrip(Of T)(value As T) As T
@@ -166,7 +166,7 @@ Public Class ContactosDataSetTests
             Dim ds = TwoContacts()
             ds.SchemaSerializationMode = mode
             Dim read = BinaryRoundTrip(ds)
-            AssertTwoContacts(read.Contactos, anaId, betoId)
+            AssertTwoContacts(read.Contactos)
         Next
 
         Dim table As New ContactosDataSet.ContactosDataTable()
